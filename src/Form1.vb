@@ -18,6 +18,10 @@ Partial Public Class Form1
         Def.TextBox21.Text = TextBox32.Text
     End Sub
 
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Me.Close()
+    End Sub
+
     Private Sub CheckBox12_CheckedChanged_1(sender As Object, e As EventArgs) Handles CheckBox12.CheckedChanged
 
     End Sub

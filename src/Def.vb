@@ -1,0 +1,3 @@
+Public Class Def
+
+End Class
